@@ -1,0 +1,4 @@
+Partial Class About
+    Inherits System.Web.UI.Page
+
+End Class

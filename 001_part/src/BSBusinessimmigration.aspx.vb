@@ -1,0 +1,4 @@
+Partial Class BSBusinessimmigration
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class BSDispute
+    Inherits System.Web.UI.Page
+
+End Class

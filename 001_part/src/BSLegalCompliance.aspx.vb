@@ -1,0 +1,4 @@
+Partial Class BSLegalCompliance
+    Inherits System.Web.UI.Page
+
+End Class

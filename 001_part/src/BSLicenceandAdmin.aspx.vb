@@ -1,0 +1,4 @@
+Partial Class BSLicenceandAdmin
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class BSProperty
+    Inherits System.Web.UI.Page
+
+End Class

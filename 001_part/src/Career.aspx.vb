@@ -1,0 +1,4 @@
+Partial Class Career
+    Inherits System.Web.UI.Page
+
+End Class

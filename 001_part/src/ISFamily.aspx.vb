@@ -1,0 +1,4 @@
+Partial Class ISFamily
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class ISHousing
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class ISImmigration
+    Inherits System.Web.UI.Page
+
+End Class

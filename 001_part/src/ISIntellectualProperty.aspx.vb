@@ -1,0 +1,4 @@
+Partial Class ISIntellectualProperty
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class ISPersonalInjury
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class ISTrustAnfProbate
+    Inherits System.Web.UI.Page
+
+End Class

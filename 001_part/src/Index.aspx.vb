@@ -1,0 +1,4 @@
+Partial Class Index
+    Inherits System.Web.UI.Page
+
+End Class

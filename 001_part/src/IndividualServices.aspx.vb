@@ -1,0 +1,4 @@
+Partial Class IndividualServices
+    Inherits System.Web.UI.Page
+
+End Class

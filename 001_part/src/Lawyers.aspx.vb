@@ -1,0 +1,4 @@
+Partial Class Lawyers
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class News
+    Inherits System.Web.UI.Page
+
+End Class

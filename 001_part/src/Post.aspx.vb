@@ -1,0 +1,4 @@
+Partial Class Post
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Practices
+    Inherits System.Web.UI.Page
+
+End Class

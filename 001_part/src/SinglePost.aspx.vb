@@ -1,0 +1,4 @@
+Partial Class SinglePost
+    Inherits System.Web.UI.Page
+
+End Class

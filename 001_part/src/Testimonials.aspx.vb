@@ -1,0 +1,4 @@
+Partial Class Testimonials
+    Inherits System.Web.UI.Page
+
+End Class
