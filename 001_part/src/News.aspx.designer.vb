@@ -1,4 +1,17 @@
+Option Strict On
+Option Explicit On
+
+
 Partial Public Class News
+
+    '''<summary>
+    '''Feed1 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated field.
+    '''To modify move field declaration from designer file to code-behind file.
+    '''</remarks>
+    Protected WithEvents Feed1 As Global.System.Web.UI.WebControls.Literal
 
     '''<summary>
     '''form1 control.
