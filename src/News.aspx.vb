@@ -16,7 +16,7 @@ Partial Class News
         Dim xmlnodelist As XmlNodeList
         Dim rssStream As Stream
 
-        Dim tempString As New StringBuilder("")
+        Dim tempString As New StringBuilder()
 
         rssStream = response.GetResponseStream()
         xmlDoc = New XmlDocument()
@@ -39,7 +39,7 @@ Partial Class News
             tempString.Append("<p>" & feed & "</p><ul>")
 
             Dim j As Integer = 0
-            Do While (j < i)
+            Do While j < i
                 ' An alternate way to grab values in a node is to use the SelectSingleNode
                 ' method and access the value with InnerText
                 Dim xmlnode As XmlNode = xmlnodelist.Item(j).SelectSingleNode("*[local-name()='title']")
@@ -56,7 +56,7 @@ Partial Class News
                     tmpLink = xmlnode.InnerText
                 End If
                 tempString.Append("<li><a href='" & tmpLink & "' target='_blank'>" & tmpTitle & "</a></li>")
-                j = (j + 1)
+                j += 1
             Loop
 
             tempString.Append("</ul>")
